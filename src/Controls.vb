@@ -17,6 +17,21 @@ Public Class runF
     Public Sub RaiseCreate()
         RaiseEvent Created(Me, EventArgs.Empty)
     End Sub
+
+    ' Mono's Application.Exit raises FormClosing again on a window whose FormClosing handler
+    ' called it, with no guard, so the handler would call it again without end. That second
+    ' FormClosing is skipped, and the window closes as it does on .NET.
+    Private closingNow As Boolean
+
+    Protected Overrides Sub OnFormClosing(e As FormClosingEventArgs)
+        If closingNow Then Return
+        closingNow = True
+        Try
+            MyBase.OnFormClosing(e)
+        Finally
+            closingNow = False
+        End Try
+    End Sub
 End Class
 
 ''' <summary>A label.</summary>
