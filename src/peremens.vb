@@ -37,7 +37,7 @@ Module peremens
         Return text
     End Function
 
-    ''' <summary>True where the pane's AllowInput lets the key not in: "All" lets every key in, any other value none.</summary>
+    ''' <summary>True to discard the key: "All" in the pane's AllowInput lets every key in, any other value none.</summary>
     Function TextBoxAllow(sender As Object, e As KeyPressEventArgs) As Boolean
         Return UCase(sender.Props.AllowInput) <> UCase("All")
     End Function
