@@ -2,8 +2,9 @@ Partial Module CodeAlg
 Public WithEvents Window10Label10 As runLb
 Public Sub Window10Label10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Window10Label10.Click
 
-    If RunProj.isINITIALIZATED = False Then
+    If RunProj.isINITIALIZATED = False And Not converting Then
         Dim Sobyt As New PropertysSobyt(Window10Label10.MyObj, e, Nothing, "Click")
+        converting = True
 
         ' Output is cleared first because each character is appended below.
         RunProj.GetObjFromUniqName("Window1.Text2").Props.Text = ""
@@ -25,6 +26,7 @@ Public Sub Window10Label10_Click(ByVal sender As Object, ByVal e As System.Event
             RunProj.GetObjFromUniqName("Window1.Text2").Props.Text = RunProj.GetObjFromUniqName("Window1.Text2").Props.Text & RunProj.GetObjFromUniqName("Window1.Memory4").Props.Value
             RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value = ToDouble(RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value) + 1
         End While
+        converting = False
         Sobyt.Zavershit()
     End If
 End Sub

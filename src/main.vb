@@ -1,10 +1,14 @@
 Partial Module CodeAlg
 	Public WithEvents Window10Label20 As runLb
+	' True while a header's click converts; a click that Application.DoEvents lets in meanwhile,
+	' on either header, is ignored, as both use the same panes and memory cells.
+	Public converting As Boolean
 
 	Public Sub Window10Label20_Click(sender As Object, e As System.EventArgs) Handles Window10Label20.Click
-		If RunProj.isINITIALIZATED Then
+		If RunProj.isINITIALIZATED Or converting Then
 		Else
 			Dim Sobyt As New PropertysSobyt(Window10Label20.MyObj, e, Nothing, "Click")
+			converting = True
 			' Clears the earlier result, so each click shows only this run's output.
 			RunProj.GetObjFromUniqName("Window1.Text1").Props.Text = "" 'Обновляем экран
 			RunProj.GetObjFromUniqName("Window1.Memory1").Props.Value = RunProj.GetObjFromUniqName("_Useful objects._Text").Props.Splitcount(RunProj.GetObjFromUniqName("Window1.Text2").Props.Text, " ")
@@ -25,6 +29,7 @@ Partial Module CodeAlg
 				RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value = peremens.ToDouble(CStr(RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value())) + 1 ' Шаг цикла 
 			End While
 			' Ends the event opened above.
+			converting = False
 			Sobyt.Zavershit()
 		End If
 	End Sub

@@ -12,6 +12,13 @@ Public Class ConvertTests
         Click(Window10Label10)
 
         Assert.Equal("privet, 7", Window10Text20.Text)
+
+        ' A click on the other header, taken in while the text is converted, leaves both panes be.
+        Window10Window10.BeginInvoke(New MethodInvoker(Sub() Click(Window10Label20)))
+        Click(Window10Label10)
+
+        Assert.Equal("привет, 7", Window10Text10.Text)
+        Assert.Equal("privet, 7", Window10Text20.Text)
     End Sub
 
     <Fact>
@@ -27,6 +34,12 @@ Public Class ConvertTests
         Window10Combo_box10.SelectedItem = "Latin"
         Window10Text20.Text = "e' e Hello"
 
+        Click(Window10Label20)
+
+        Assert.Equal("éeHello", Window10Text10.Text)
+
+        ' The same header clicked again while the text is converted.
+        Window10Window10.BeginInvoke(New MethodInvoker(Sub() Click(Window10Label20)))
         Click(Window10Label20)
 
         Assert.Equal("éeHello", Window10Text10.Text)
