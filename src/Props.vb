@@ -24,7 +24,7 @@ Public MustInherit Class ControlProps
     Inherits ObjProps
     Protected ReadOnly c As Control
     Private loaded As Boolean
-    Private visibleValue, backColorValue, foreColorValue, contextMenuValue As String
+    Private visibleValue, backColorValue, foreColorValue, contextMenuStripValue As String
 
     Sub New(control As Control)
         c = control
@@ -39,12 +39,12 @@ Public MustInherit Class ControlProps
     Public Property ToolTip As String
 
     ''' <summary>The context menu ("Nothing": none).</summary>
-    Default Public Property ContextMenu(byName As Boolean) As String
+    Public Property ContextMenuStrip(byName As Boolean) As String
         Get
-            Return contextMenuValue
+            Return contextMenuStripValue
         End Get
         Set(value As String)
-            contextMenuValue = value
+            contextMenuStripValue = value
         End Set
     End Property
 
