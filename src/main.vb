@@ -15,18 +15,18 @@ Partial Module CodeAlg
 			RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value = 1 'счётчик символов
 			' Piece indexes start at 1 and the count is inclusive, so a text with 3 pieces runs
 			' the body for 1, 2 and 3; both values are compared as numbers.
-			While peremens.returnBoolean(CStr(peremens.ToDouble(CStr(RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value)) <= peremens.ToDouble(CStr(RunProj.GetObjFromUniqName("Window1.Memory1").Props.Value))))
+			While peremens.returnBoolean(peremens.ToDouble(RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value) <= peremens.ToDouble(RunProj.GetObjFromUniqName("Window1.Memory1").Props.Value))
 				' Lets the window repaint and respond while long texts are processed.
 				Application.DoEvents()
 				RunProj.GetObjFromUniqName("Window1.Memory3").Props.Value = RunProj.GetObjFromUniqName("_Useful objects._Text").Props.Split(RunProj.GetObjFromUniqName("Window1.Text2").Props.Text, " ", RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value)
-				If peremens.returnBoolean(CStr(UCase(RunProj.GetObjFromUniqName("_Useful objects._Files and paths").Props.Existfile("Explorerpedia\Translit\ASCII^UTF-8\" & RunProj.GetObjFromUniqName("Window1.Combo box1").Props.Selecteditem & "\" & RunProj.GetObjFromUniqName("Window1.Memory3").Props.Value & ".txt")) = UCase("Yes"))) Then
+				If peremens.returnBoolean(UCase(RunProj.GetObjFromUniqName("_Useful objects._Files and paths").Props.Existfile("Explorerpedia\Translit\ASCII^UTF-8\" & RunProj.GetObjFromUniqName("Window1.Combo box1").Props.Selecteditem & "\" & RunProj.GetObjFromUniqName("Window1.Memory3").Props.Value & ".txt")) = UCase("Yes")) Then
 					RunProj.GetObjFromUniqName("Window1.Memory4").Props.Value = RunProj.GetObjFromUniqName("_Useful objects._Files and paths").Props.Openfile("Explorerpedia\Translit\ASCII^UTF-8\" & RunProj.GetObjFromUniqName("Window1.Combo box1").Props.Selecteditem & "\" & RunProj.GetObjFromUniqName("Window1.Memory3").Props.Value & ".txt", "UTF-8")
 				Else
 					RunProj.GetObjFromUniqName("Window1.Memory4").Props.Value = RunProj.GetObjFromUniqName("Window1.Memory3").Props.Value
 				End If
 				' The space separator is not added back, so the replacements are joined directly.
-				RunProj.GetObjFromUniqName("Window1.Text1").Props.Text = RunProj.GetObjFromUniqName("Window1.Text1").Props.Text() & RunProj.GetObjFromUniqName("Window1.Memory4").Props.Value() 'Дописываем строку
-				RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value = peremens.ToDouble(CStr(RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value())) + 1 ' Шаг цикла 
+				RunProj.GetObjFromUniqName("Window1.Text1").Props.Text = RunProj.GetObjFromUniqName("Window1.Text1").Props.Text & RunProj.GetObjFromUniqName("Window1.Memory4").Props.Value 'Дописываем строку
+				RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value = peremens.ToDouble(RunProj.GetObjFromUniqName("Window1.Memory2").Props.Value) + 1 ' Шаг цикла 
 			End While
 			' Ends the event opened above.
 			converting = False
@@ -59,7 +59,7 @@ Public Structure MySplitStruct
 	End Sub
 	Sub New(texts As String)
 		ReDim Me.splity(0)
-		Me.splity(0) = CStr(0)
+		Me.splity(0) = "0"
 		ReDim Me.texty(0)
 		Me.texty(0) = texts
 		ReDim Me.indexy(0)
